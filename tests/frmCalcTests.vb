@@ -1,0 +1,63 @@
+' Each test drives a shown frmCalc as its user does: fills the text boxes of a tab, clicks its
+' button and reads the result box.
+Public Class frmCalcTests
+    Implements IDisposable
+
+    Private ReadOnly form As New frmCalc()
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private Sub Press(ByVal page As TabPage, ByVal button As Button)
+        form.TabControl1.SelectedTab = page
+        button.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsBannerAndLinksToTheSite()
+        Assert.NotNull(form.Panel1.BackgroundImage)
+        Assert.Equal("www.obbeTec.com", form.LinkLabel1.Links(0).LinkData)
+    End Sub
+
+    <Fact>
+    Public Sub TireHeightInInches()
+        form.txtCSW.Text = "285"
+        form.txtAR.Text = "75"
+        form.txtWD.Text = "16"
+        Press(form.tTireSize, form.btnCalc)
+        Assert.Equal("32.8", form.txtInches.Text)
+    End Sub
+
+    <Fact>
+    Public Sub NewGearRatioAfterTireChange()
+        form.txtNTS.Text = "35"
+        form.txtOGR.Text = "3.73"
+        form.txtOTS.Text = "31"
+        Press(form.tNewGearRatio, form.btnCalcNGR)
+        Assert.Equal("4.21", form.txtNGR.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OverallCrawlRatio()
+        form.txtTR.Text = "4.03"
+        form.txtTCR.Text = "2.72"
+        form.txtAxleRatio.Text = "3.73"
+        Press(form.tCrawlRatio, form.btnOverallRatio)
+        Assert.Equal("40.89", form.txtOverallRatio.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BlankOrNonNumericFieldCountsAsZero()
+        form.txtCSW.Text = "285"
+        form.txtAR.Text = "75"
+        form.txtWD.Text = "R16"
+        Press(form.tTireSize, form.btnCalc)
+        Assert.Equal("16.8", form.txtInches.Text)
+    End Sub
+
+End Class
