@@ -15,7 +15,7 @@ Public Class frmCalc
         LinkLabel1.Links.Add(0, 24, "www.obbeTec.com")
     End Sub
 
-    Private Sub Panel1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseClick
         BrowseTo("www.obbeTec.com")
     End Sub
 
