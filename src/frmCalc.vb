@@ -20,8 +20,7 @@ Public Class frmCalc
     End Sub
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
-        ' Blank or non-numeric text fails conversion; that assignment is skipped and the value
-        ' stays 0.
+        ' Blank or non-numeric text fails conversion, and the user is asked for numbers.
         On Error Resume Next
         Dim CrossSectionWidth As Double
         Dim AspectRatio As Double
@@ -30,6 +29,10 @@ Public Class frmCalc
         CrossSectionWidth = txtCSW.Text
         AspectRatio = txtAR.Text
         WheelDiameter = txtWD.Text
+        If Err.Number <> 0 Then
+            MsgBox("Please enter a number in each field.")
+            Exit Sub
+        End If
         ' The sidewall height is counted twice, above and below the rim, and millimetres are
         ' turned into inches. For 285/75R16, 285 × 0.75 × 2 / 25.4 + 16 ≈ 32.83.
         Inches = CrossSectionWidth * (AspectRatio / 100) * 2 / 25.4 + WheelDiameter
@@ -51,6 +54,10 @@ Public Class frmCalc
         NewTireSize = txtNTS.Text
         OldGearRatio = txtOGR.Text
         OldTireSize = txtOTS.Text
+        If Err.Number <> 0 Then
+            MsgBox("Please enter a number in each field.")
+            Exit Sub
+        End If
         ' A zero old tire size gives a non-finite Double here rather than raising an error.
         NewGearRatio = NewTireSize * OldGearRatio / OldTireSize
         NewGearRatio = CInt(NewGearRatio * 100) / 100
@@ -66,6 +73,10 @@ Public Class frmCalc
         TransmissionRatio = txtTR.Text
         TransferRatio = txtTCR.Text
         AxleRatio = txtAxleRatio.Text
+        If Err.Number <> 0 Then
+            MsgBox("Please enter a number in each field.")
+            Exit Sub
+        End If
         OverallRatio = TransmissionRatio * TransferRatio * AxleRatio
         OverallRatio = CInt(OverallRatio * 100) / 100
         txtOverallRatio.Text = OverallRatio
