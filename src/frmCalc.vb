@@ -11,7 +11,7 @@ Public Class frmCalc
         BrowseTo(e.Link.LinkData.ToString())
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LinkLabel1.Links.Add(0, 24, "www.obbeTec.com")
     End Sub
 
@@ -64,7 +64,7 @@ Public Class frmCalc
         txtNGR.Text = NewGearRatio
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOverallRatio.Click
+    Private Sub btnOverallRatio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOverallRatio.Click
         On Error Resume Next
         Dim AxleRatio As Double
         Dim TransferRatio As Double
