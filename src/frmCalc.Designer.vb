@@ -62,9 +62,9 @@ Partial Class frmCalc
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
         Me.WebBrowser2 = New System.Windows.Forms.WebBrowser
         Me.Panel1 = New System.Windows.Forms.Panel
-        Dim TabPage3 As System.Windows.Forms.TabPage
-        TabPage3 = New System.Windows.Forms.TabPage
-        TabPage3.SuspendLayout()
+        Dim tResources As System.Windows.Forms.TabPage
+        tResources = New System.Windows.Forms.TabPage
+        tResources.SuspendLayout()
         Me.TabControl1.SuspendLayout()
         Me.tTireSize.SuspendLayout()
         Me.tNewGearRatio.SuspendLayout()
@@ -72,16 +72,16 @@ Partial Class frmCalc
         Me.tHelp.SuspendLayout()
         Me.SuspendLayout()
         '
-        'TabPage3
+        'tResources
         '
-        TabPage3.Controls.Add(Me.WebBrowser3)
-        TabPage3.Location = New System.Drawing.Point(4, 22)
-        TabPage3.Name = "tResources"
-        TabPage3.Padding = New System.Windows.Forms.Padding(3)
-        TabPage3.Size = New System.Drawing.Size(505, 351)
-        TabPage3.TabIndex = 4
-        TabPage3.Text = "Resources"
-        TabPage3.UseVisualStyleBackColor = True
+        tResources.Controls.Add(Me.WebBrowser3)
+        tResources.Location = New System.Drawing.Point(4, 22)
+        tResources.Name = "tResources"
+        tResources.Padding = New System.Windows.Forms.Padding(3)
+        tResources.Size = New System.Drawing.Size(505, 351)
+        tResources.TabIndex = 4
+        tResources.Text = "Resources"
+        tResources.UseVisualStyleBackColor = True
         '
         'WebBrowser3
         '
@@ -184,7 +184,7 @@ Partial Class frmCalc
         Me.TabControl1.Controls.Add(Me.tNewGearRatio)
         Me.TabControl1.Controls.Add(Me.tCrawlRatio)
         Me.TabControl1.Controls.Add(Me.tHelp)
-        Me.TabControl1.Controls.Add(TabPage3)
+        Me.TabControl1.Controls.Add(tResources)
         Me.TabControl1.Location = New System.Drawing.Point(-3, 84)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
@@ -504,7 +504,7 @@ Partial Class frmCalc
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "frmCalc"
         Me.Text = "obbeTec.com - 4x4 Calculator"
-        TabPage3.ResumeLayout(False)
+        tResources.ResumeLayout(False)
         Me.TabControl1.ResumeLayout(False)
         Me.tTireSize.ResumeLayout(False)
         Me.tTireSize.PerformLayout()
